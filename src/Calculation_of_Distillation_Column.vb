@@ -1,0 +1,260 @@
+Public Class Calculation_of_Distillation_Column
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+    End Sub
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+
+
+    End Sub
+
+    Private Sub Enter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Enter.Click
+
+        Button_Calculate.Enabled = True
+        Button_DelLastRow.Enabled = True
+        Button_DeleteAll.Enabled = True
+
+        Dim RowNumber As Integer
+        Dim N As Integer = CInt(TextBox_NumberOfComponents.Text)
+
+        For RowNumber = 1 To N
+            DataGridView1.Rows.Add(New String() {CStr(RowNumber)})
+        Next
+
+        TextBox_NumberOfComponents.Enabled = False
+        Button_Enter.Enabled = False
+    End Sub
+
+    Private Sub Button_AddRaw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddRow.Click
+
+        Button_DelLastRow.Enabled = True
+        Button_DeleteAll.Enabled = True
+
+        Dim RowNumber As Integer
+        ' The new row continues the numbering after the rows already in the grid.
+        RowNumber = DataGridView1.RowCount + 1
+
+        DataGridView1.Rows.Add(New String() {CStr(RowNumber)})
+
+        TextBox_NumberOfComponents.Enabled = False
+        Button_Enter.Enabled = False
+
+    End Sub
+
+    Private Sub StructureOfRawMaterial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Button_Calculate.Enabled = False
+        Button_DelLastRow.Enabled = False
+        Button_DeleteAll.Enabled = False
+        Button_Enter.Enabled = False
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DeleteAll.Click
+
+        Dim Nrows As Integer
+
+        Nrows = DataGridView1.Rows.Count
+
+        Button_Calculate.Enabled = False
+        Button_AddRow.Enabled = True
+        Button_DelLastRow.Enabled = False
+
+        DataGridView1.Rows.Clear()
+
+        TextBox_NumberOfComponents.Enabled = True
+        Button_Enter.Enabled = True
+        Button_DeleteAll.Enabled = False
+    End Sub
+
+    Private Sub Button_DeleteSelectedRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub DataGridView1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseClick
+
+    End Sub
+
+    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+
+    End Sub
+
+    Private Sub Button_DelLastRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DelLastRow.Click
+
+        Dim RowNumberRemove As Integer
+        Button_Calculate.Enabled = True
+        Button_AddRow.Enabled = True
+
+
+        RowNumberRemove = DataGridView1.Rows.Count - 1
+        If (RowNumberRemove > -1) Then
+            DataGridView1.Rows.Remove(DataGridView1.Rows(RowNumberRemove))
+        End If
+        ' A value of 0 or less means the grid is now empty, so the form goes back to its starting
+        ' state.
+        If (RowNumberRemove <= 0) Then
+            Button_Calculate.Enabled = False
+            Button_DelLastRow.Enabled = False
+            Button_DeleteAll.Enabled = False
+            Button_Enter.Enabled = True
+            TextBox_NumberOfComponents.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub TextBox_NumberOfComponents_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_NumberOfComponents.TextChanged
+        Dim TextBox_NumberOfComponentsEmpty As String
+
+        ' The Enter button here depends on the feed box; the handler for the feed box checks this
+        ' box instead.
+        TextBox_NumberOfComponentsEmpty = TextBox_Production.Text
+        If TextBox_NumberOfComponentsEmpty = "" Then
+            Button_Enter.Enabled = False
+        Else
+            Button_Enter.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Button_Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Calculate.Click
+
+        ' Row adding stays off after a calculation so the SUM row remains last, which the totals
+        ' check and the file export both depend on.
+        Button_AddRow.Enabled = False
+
+        Dim C As Integer = 0
+        ' This is the index of the last row, which is the SUM row from an earlier run if one
+        ' exists. It is read before any row is added.
+        Dim TotalNumberRow As Integer = DataGridView1.Rows.Count - 1
+        Dim TotalPerMin As Decimal = CDec(TextBox_Production.Text)
+        Dim MolecularMass As Integer = 0
+
+        Dim MolarPercent As Decimal = 0
+        Dim MolarNum As Decimal = 0
+        Dim MassPercent As Double = 0
+        Dim MassPerMin As Double = 0
+        Dim MolarPerMin As Decimal = 0
+        Dim MassPercentPerSum As Double = 0
+
+        Dim MolarUnit As Decimal = 0
+        Dim MassUnit As Decimal = 0
+        Dim AverMolecMass As Decimal = 0
+
+        For C = 0 To TotalNumberRow
+            ' Skipping the "SUM :" row keeps earlier totals out of the sums when Calculate is run
+            ' again.
+            If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
+                MolecularMass = CInt((DataGridView1.Rows(C).Cells(1).Value))
+                MolarPercent = (CDec(DataGridView1.Rows(C).Cells(2).Value))
+                ' CInt rounds the molecular mass to a whole number before the product. Example: 18
+                ' at 50 % gives 900, and 46 at 50 % gives 2300, so MassUnit is 3200.
+                MolarNum = MolecularMass * MolarPercent
+
+                DataGridView1.Rows(C).Cells(3).Value = MolarNum
+                MassUnit = MassUnit + MolarNum
+                ' This is the sum of the molar percents, which is shown in the molar column of the
+                ' SUM row.
+                AverMolecMass = AverMolecMass + MolarPercent
+
+            End If
+        Next
+
+        For C = 0 To TotalNumberRow
+            If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
+                MolarNum = DataGridView1.Rows(C).Cells(3).Value
+                ' The mass share is kept as a fraction, not a percent, so the rows sum to 1.
+                ' Example: 900/3200 = 0.28125 and 2300/3200 = 0.71875.
+                MassPercent = (CDec(MolarNum)) / CDec(MassUnit) ' from Decimal -> Dbl
+                DataGridView1.Rows(C).Cells(4).Value = MassPercent
+                MassPercentPerSum = MassPercentPerSum + MassPercent
+            End If
+        Next
+
+        For C = 0 To TotalNumberRow
+            If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
+                ' Dividing by the sum of the fractions makes the kg/h values add up to the feed.
+                ' Example: with a feed of 1000, the rows get 281.25 and 718.75.
+                MassPerMin = DataGridView1.Rows(C).Cells(4).Value * (TotalPerMin) / (MassPercentPerSum)
+                DataGridView1.Rows(C).Cells(5).Value = MassPerMin
+                ' kmol/h is kg/h divided by the molecular mass. Example: 281.25/18 = 15.625 and
+                ' 718.75/46 = 15.625.
+                MolarPerMin = MassPerMin / (DataGridView1.Rows(C).Cells(1).Value)
+                DataGridView1.Rows(C).Cells(6).Value = MolarPerMin
+                MolarUnit = MolarUnit + MolarPerMin
+            End If
+        Next
+
+        ' The totals row is added only when the last row is not already "SUM :", so pressing
+        ' Calculate again overwrites the same totals row instead of adding another.
+        If CStr(DataGridView1.Rows(TotalNumberRow).Cells(0).Value) <> "SUM :" Then
+            DataGridView1.Rows.Add()
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(0).Value = "SUM :"
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(2).Value = AverMolecMass
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(3).Value = MassUnit
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(4).Value = MassPercentPerSum
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(5).Value = TotalPerMin
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(6).Value = MolarUnit
+        Else
+            DataGridView1.Rows(TotalNumberRow).Cells(2).Value = AverMolecMass
+            DataGridView1.Rows(TotalNumberRow).Cells(3).Value = MassUnit
+            DataGridView1.Rows(TotalNumberRow).Cells(4).Value = MassPercentPerSum
+            DataGridView1.Rows(TotalNumberRow).Cells(5).Value = TotalPerMin
+            DataGridView1.Rows(TotalNumberRow).Cells(6).Value = MolarUnit
+        End If
+
+    End Sub
+
+    Private Sub Button_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print.Click
+        Dim PrintData As String
+        Dim StringToFile As Double
+        Dim ColumnString As Integer
+        Dim RowNumberString As Integer
+        Dim TotalNumber As Integer
+
+
+        ' separate header from other data 
+        PrintData = TextBox_Path.Text
+        ' The last row is written as the SUM row, so this assumes Calculate has already run.
+        TotalNumber = DataGridView1.Rows.Count - 1
+        ' Each call opens the file, appends the text because of True, and closes it again, so
+        ' repeated prints add to the end of the file.
+        My.Computer.FileSystem.WriteAllText(PrintData, "#    MolecMass Molar,% AvM_Mass   Mass,%   Kg/h        KMol/h", True)
+        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+        For RowNumberString = 0 To TotalNumber      ' # of rows
+            For ColumnString = 0 To 6               '# of columns
+                If (RowNumberString = TotalNumber And ColumnString = 0) Then
+                    My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, "--------------------------------------------------", True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, "SUM :", True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                ElseIf (RowNumberString = TotalNumber And ColumnString = 1) Then
+                    ' The SUM row has no molecular mass, so an empty field and a tab keep the
+                    ' columns aligned.
+                    My.Computer.FileSystem.WriteAllText(PrintData, "", True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                Else
+                    ' The shown text of the cell is converted to Double so it can be written with
+                    ' four decimals.
+                    StringToFile = DataGridView1.Rows(RowNumberString).Cells(ColumnString).FormattedValue
+                    My.Computer.FileSystem.WriteAllText(PrintData, Format(StringToFile, ".0000"), True)
+                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                End If
+            Next
+
+            My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+        Next
+        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+    End Sub
+
+    Private Sub TextBox_Production_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Production.TextChanged
+        Dim TextBox_NumberOfComponentsEmpty As String
+
+        TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
+        If TextBox_NumberOfComponentsEmpty = "" Then
+            Button_Enter.Enabled = False
+        Else
+            Button_Enter.Enabled = True
+        End If
+    End Sub
+End Class
