@@ -105,9 +105,7 @@ Public Class Calculation_of_Distillation_Column
     Private Sub TextBox_NumberOfComponents_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_NumberOfComponents.TextChanged
         Dim TextBox_NumberOfComponentsEmpty As String
 
-        ' The Enter button here depends on the feed box; the handler for the feed box checks this
-        ' box instead.
-        TextBox_NumberOfComponentsEmpty = TextBox_Production.Text
+        TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
         If TextBox_NumberOfComponentsEmpty = "" Then
             Button_Enter.Enabled = False
         Else
