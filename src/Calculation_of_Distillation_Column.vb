@@ -159,9 +159,9 @@ Public Class Calculation_of_Distillation_Column
         For C = 0 To TotalNumberRow
             If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
                 MolarNum = DataGridView1.Rows(C).Cells(3).Value
-                ' The mass share is kept as a fraction, not a percent, so the rows sum to 1.
-                ' Example: 900/3200 = 0.28125 and 2300/3200 = 0.71875.
-                MassPercent = (CDec(MolarNum)) / CDec(MassUnit) ' from Decimal -> Dbl
+                ' The mass share is a percent, so the rows sum to 100.
+                ' Example: 100*900/3200 = 28.125 and 100*2300/3200 = 71.875.
+                MassPercent = 100 * (CDec(MolarNum)) / CDec(MassUnit) ' from Decimal -> Dbl
                 DataGridView1.Rows(C).Cells(4).Value = MassPercent
                 MassPercentPerSum = MassPercentPerSum + MassPercent
             End If
@@ -169,7 +169,7 @@ Public Class Calculation_of_Distillation_Column
 
         For C = 0 To TotalNumberRow
             If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
-                ' Dividing by the sum of the fractions makes the kg/h values add up to the feed.
+                ' Dividing by the sum of the mass percents makes the kg/h values add up to the feed.
                 ' Example: with a feed of 1000, the rows get 281.25 and 718.75.
                 MassPerMin = DataGridView1.Rows(C).Cells(4).Value * (TotalPerMin) / (MassPercentPerSum)
                 DataGridView1.Rows(C).Cells(5).Value = MassPerMin
