@@ -48,6 +48,7 @@ Public Class Calculation_of_Distillation_Column
         Button_DelLastRow.Enabled = False
         Button_DeleteAll.Enabled = False
         Button_Enter.Enabled = False
+        Button_Print.Enabled = False
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DeleteAll.Click
@@ -57,13 +58,14 @@ Public Class Calculation_of_Distillation_Column
         Nrows = DataGridView1.Rows.Count
 
         Button_Calculate.Enabled = False
+        Button_Print.Enabled = False
         Button_AddRow.Enabled = True
         Button_DelLastRow.Enabled = False
 
         DataGridView1.Rows.Clear()
 
         TextBox_NumberOfComponents.Enabled = True
-        Button_Enter.Enabled = True
+        Button_Enter.Enabled = TextBox_NumberOfComponents.Text <> "" And TextBox_Production.Text <> ""
         Button_DeleteAll.Enabled = False
     End Sub
 
@@ -82,7 +84,10 @@ Public Class Calculation_of_Distillation_Column
     Private Sub Button_DelLastRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DelLastRow.Click
 
         Dim RowNumberRemove As Integer
-        Button_Calculate.Enabled = True
+        Button_Calculate.Enabled = TextBox_Production.Text <> ""
+        ' The last row is the SUM row after Calculate, so there is nothing to print until the next
+        ' Calculate.
+        Button_Print.Enabled = False
         Button_AddRow.Enabled = True
 
 
@@ -96,7 +101,7 @@ Public Class Calculation_of_Distillation_Column
             Button_Calculate.Enabled = False
             Button_DelLastRow.Enabled = False
             Button_DeleteAll.Enabled = False
-            Button_Enter.Enabled = True
+            Button_Enter.Enabled = TextBox_NumberOfComponents.Text <> "" And TextBox_Production.Text <> ""
             TextBox_NumberOfComponents.Enabled = True
         End If
 
@@ -106,7 +111,7 @@ Public Class Calculation_of_Distillation_Column
         Dim TextBox_NumberOfComponentsEmpty As String
 
         TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
-        If TextBox_NumberOfComponentsEmpty = "" Then
+        If TextBox_NumberOfComponentsEmpty = "" Or TextBox_Production.Text = "" Then
             Button_Enter.Enabled = False
         Else
             Button_Enter.Enabled = True
@@ -124,7 +129,7 @@ Public Class Calculation_of_Distillation_Column
         ' exists. It is read before any row is added.
         Dim TotalNumberRow As Integer = DataGridView1.Rows.Count - 1
         Dim TotalPerMin As Decimal = CDec(TextBox_Production.Text)
-        Dim MolecularMass As Integer = 0
+        Dim MolecularMass As Decimal = 0
 
         Dim MolarPercent As Decimal = 0
         Dim MolarNum As Decimal = 0
@@ -141,10 +146,9 @@ Public Class Calculation_of_Distillation_Column
             ' Skipping the "SUM :" row keeps earlier totals out of the sums when Calculate is run
             ' again.
             If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
-                MolecularMass = CInt((DataGridView1.Rows(C).Cells(1).Value))
+                MolecularMass = CDec((DataGridView1.Rows(C).Cells(1).Value))
                 MolarPercent = (CDec(DataGridView1.Rows(C).Cells(2).Value))
-                ' CInt rounds the molecular mass to a whole number before the product. Example: 18
-                ' at 50 % gives 900, and 46 at 50 % gives 2300, so MassUnit is 3200.
+                ' Example: 18 at 50 % gives 900, and 46 at 50 % gives 2300, so MassUnit is 3200.
                 MolarNum = MolecularMass * MolarPercent
 
                 DataGridView1.Rows(C).Cells(3).Value = MolarNum
@@ -198,6 +202,7 @@ Public Class Calculation_of_Distillation_Column
             DataGridView1.Rows(TotalNumberRow).Cells(5).Value = TotalPerMin
             DataGridView1.Rows(TotalNumberRow).Cells(6).Value = MolarUnit
         End If
+        Button_Print.Enabled = True
 
     End Sub
 
@@ -211,7 +216,7 @@ Public Class Calculation_of_Distillation_Column
 
         ' separate header from other data 
         PrintData = TextBox_Path.Text
-        ' The last row is written as the SUM row, so this assumes Calculate has already run.
+        ' The last row is written as the SUM row; Print is enabled only after Calculate has added it.
         TotalNumber = DataGridView1.Rows.Count - 1
         ' Each call opens the file, appends the text because of True, and closes it again, so
         ' repeated prints add to the end of the file.
@@ -249,10 +254,13 @@ Public Class Calculation_of_Distillation_Column
         Dim TextBox_NumberOfComponentsEmpty As String
 
         TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
-        If TextBox_NumberOfComponentsEmpty = "" Then
+        If TextBox_NumberOfComponentsEmpty = "" Or TextBox_Production.Text = "" Then
             Button_Enter.Enabled = False
         Else
-            Button_Enter.Enabled = True
+            ' Once the grid is entered the count box is locked, and Enter Data stays off.
+            Button_Enter.Enabled = TextBox_NumberOfComponents.Enabled
         End If
+        ' Calculate reads the feed, so it waits for one.
+        Button_Calculate.Enabled = TextBox_Production.Text <> "" And DataGridView1.Rows.Count > 0
     End Sub
 End Class

@@ -39,6 +39,7 @@ Public Class FormTests
         Assert.False(Form.Button_DelLastRow.Enabled)
         Assert.False(Form.Button_DeleteAll.Enabled)
         Assert.True(Form.Button_AddRow.Enabled)
+        Assert.False(Form.Button_Print.Enabled)
     End Sub
 
     <Fact>
@@ -54,6 +55,9 @@ Public Class FormTests
         Assert.True(Form.Button_Enter.Enabled)
         Form.TextBox_NumberOfComponents.Text = ""
         Assert.False(Form.Button_Enter.Enabled)
+        Form.TextBox_NumberOfComponents.Text = "2"
+        Form.TextBox_Production.Text = ""
+        Assert.False(Form.Button_Enter.Enabled)
 
         EnterData()
 
@@ -61,6 +65,14 @@ Public Class FormTests
         Assert.Equal("1", Cell(0, 0))
         Assert.Equal("2", Cell(1, 0))
         Assert.False(Form.TextBox_NumberOfComponents.Enabled)
+        Assert.False(Form.Button_Enter.Enabled)
+        Assert.True(Form.Button_Calculate.Enabled)
+        Assert.False(Form.Button_Print.Enabled)
+
+        ' A new feed does not enter the grid twice, and Calculate waits while the feed is empty.
+        Form.TextBox_Production.Text = ""
+        Assert.False(Form.Button_Calculate.Enabled)
+        Form.TextBox_Production.Text = "2000"
         Assert.False(Form.Button_Enter.Enabled)
         Assert.True(Form.Button_Calculate.Enabled)
     End Sub
@@ -85,6 +97,12 @@ Public Class FormTests
         Form.Button_DelLastRow.PerformClick()
         AssertStartingState()
         Assert.True(Form.Button_Enter.Enabled)
+
+        ' Rows added with no count typed leave Enter Data off once they are deleted.
+        Form.TextBox_NumberOfComponents.Text = ""
+        Form.Button_AddRow.PerformClick()
+        Form.Button_DelLastRow.PerformClick()
+        Assert.False(Form.Button_Enter.Enabled)
     End Sub
 
     <Fact>
@@ -94,6 +112,11 @@ Public Class FormTests
 
         AssertStartingState()
         Assert.True(Form.Button_Enter.Enabled)
+
+        Form.TextBox_NumberOfComponents.Text = ""
+        Form.Button_AddRow.PerformClick()
+        Form.Button_DeleteAll.PerformClick()
+        Assert.False(Form.Button_Enter.Enabled)
     End Sub
 
     <Fact>
@@ -108,8 +131,10 @@ Public Class FormTests
         Assert.Equal({100.0, 3200.0, 100.0, 1000.0, 31.25}, {CDbl(Cell(2, 2)), CDbl(Cell(2, 3)), CDbl(Cell(2, 4)), CDbl(Cell(2, 5)), CDbl(Cell(2, 6))})
         Assert.False(Form.Button_AddRow.Enabled)
 
-        ' Deleting the SUM row lets rows be added again, numbered after the components.
+        ' Deleting the SUM row lets rows be added again, numbered after the components, and
+        ' leaves nothing to print until the next Calculate.
         Form.Button_DelLastRow.PerformClick()
+        Assert.False(Form.Button_Print.Enabled)
         Form.Button_AddRow.PerformClick()
         Assert.Equal("3", Cell(2, 0))
     End Sub
