@@ -27,7 +27,7 @@ Public Class Calculation_of_Distillation_Column
         Button_Enter.Enabled = False
     End Sub
 
-    Private Sub Button_AddRaw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddRow.Click
+    Private Sub Button_AddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_AddRow.Click
 
         Button_DelLastRow.Enabled = True
         Button_DeleteAll.Enabled = True
@@ -51,11 +51,7 @@ Public Class Calculation_of_Distillation_Column
         Button_Print.Enabled = False
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DeleteAll.Click
-
-        Dim Nrows As Integer
-
-        Nrows = DataGridView1.Rows.Count
+    Private Sub Button_DeleteAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DeleteAll.Click
 
         Button_Calculate.Enabled = False
         Button_Print.Enabled = False
