@@ -104,10 +104,7 @@ Public Class Calculation_of_Distillation_Column
     End Sub
 
     Private Sub TextBox_NumberOfComponents_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_NumberOfComponents.TextChanged
-        Dim TextBox_NumberOfComponentsEmpty As String
-
-        TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
-        If TextBox_NumberOfComponentsEmpty = "" Or TextBox_Production.Text = "" Then
+        If TextBox_NumberOfComponents.Text = "" Or TextBox_Production.Text = "" Then
             Button_Enter.Enabled = False
         Else
             Button_Enter.Enabled = True
@@ -247,10 +244,7 @@ Public Class Calculation_of_Distillation_Column
     End Sub
 
     Private Sub TextBox_Production_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Production.TextChanged
-        Dim TextBox_NumberOfComponentsEmpty As String
-
-        TextBox_NumberOfComponentsEmpty = TextBox_NumberOfComponents.Text
-        If TextBox_NumberOfComponentsEmpty = "" Or TextBox_Production.Text = "" Then
+        If TextBox_NumberOfComponents.Text = "" Or TextBox_Production.Text = "" Then
             Button_Enter.Enabled = False
         Else
             ' Once the grid is entered the count box is locked, and Enter Data stays off.
