@@ -121,19 +121,19 @@ Public Class Calculation_of_Distillation_Column
         ' This is the index of the last row, which is the SUM row from an earlier run if one
         ' exists. It is read before any row is added.
         Dim TotalNumberRow As Integer = DataGridView1.Rows.Count - 1
-        Dim TotalPerMin As Decimal = CDec(TextBox_Production.Text)
+        Dim TotalPerHour As Decimal = CDec(TextBox_Production.Text)
         Dim MolecularMass As Decimal = 0
 
         Dim MolarPercent As Decimal = 0
         Dim MolarNum As Decimal = 0
         Dim MassPercent As Double = 0
-        Dim MassPerMin As Double = 0
-        Dim MolarPerMin As Decimal = 0
+        Dim MassPerHour As Double = 0
+        Dim MolarPerHour As Decimal = 0
         Dim MassPercentPerSum As Double = 0
 
         Dim MolarUnit As Decimal = 0
         Dim MassUnit As Decimal = 0
-        Dim AverMolecMass As Decimal = 0
+        Dim MolarPercentPerSum As Decimal = 0
 
         For C = 0 To TotalNumberRow
             ' Skipping the "SUM :" row keeps earlier totals out of the sums when Calculate is run
@@ -148,7 +148,7 @@ Public Class Calculation_of_Distillation_Column
                 MassUnit = MassUnit + MolarNum
                 ' This is the sum of the molar percents, which is shown in the molar column of the
                 ' SUM row.
-                AverMolecMass = AverMolecMass + MolarPercent
+                MolarPercentPerSum = MolarPercentPerSum + MolarPercent
 
             End If
         Next
@@ -158,7 +158,7 @@ Public Class Calculation_of_Distillation_Column
                 MolarNum = DataGridView1.Rows(C).Cells(3).Value
                 ' The mass share is a percent, so the rows sum to 100.
                 ' Example: 100*900/3200 = 28.125 and 100*2300/3200 = 71.875.
-                MassPercent = 100 * (CDec(MolarNum)) / CDec(MassUnit) ' from Decimal -> Dbl
+                MassPercent = 100 * MolarNum / MassUnit ' from Decimal -> Dbl
                 DataGridView1.Rows(C).Cells(4).Value = MassPercent
                 MassPercentPerSum = MassPercentPerSum + MassPercent
             End If
@@ -168,13 +168,13 @@ Public Class Calculation_of_Distillation_Column
             If (DataGridView1.Rows(C).Cells(0).Value <> "SUM :") Then
                 ' Dividing by the sum of the mass percents makes the kg/h values add up to the feed.
                 ' Example: with a feed of 1000, the rows get 281.25 and 718.75.
-                MassPerMin = DataGridView1.Rows(C).Cells(4).Value * (TotalPerMin) / (MassPercentPerSum)
-                DataGridView1.Rows(C).Cells(5).Value = MassPerMin
+                MassPerHour = DataGridView1.Rows(C).Cells(4).Value * (TotalPerHour) / (MassPercentPerSum)
+                DataGridView1.Rows(C).Cells(5).Value = MassPerHour
                 ' kmol/h is kg/h divided by the molecular mass. Example: 281.25/18 = 15.625 and
                 ' 718.75/46 = 15.625.
-                MolarPerMin = MassPerMin / (DataGridView1.Rows(C).Cells(1).Value)
-                DataGridView1.Rows(C).Cells(6).Value = MolarPerMin
-                MolarUnit = MolarUnit + MolarPerMin
+                MolarPerHour = MassPerHour / (DataGridView1.Rows(C).Cells(1).Value)
+                DataGridView1.Rows(C).Cells(6).Value = MolarPerHour
+                MolarUnit = MolarUnit + MolarPerHour
             End If
         Next
 
@@ -183,16 +183,16 @@ Public Class Calculation_of_Distillation_Column
         If CStr(DataGridView1.Rows(TotalNumberRow).Cells(0).Value) <> "SUM :" Then
             DataGridView1.Rows.Add()
             DataGridView1.Rows(TotalNumberRow + 1).Cells(0).Value = "SUM :"
-            DataGridView1.Rows(TotalNumberRow + 1).Cells(2).Value = AverMolecMass
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(2).Value = MolarPercentPerSum
             DataGridView1.Rows(TotalNumberRow + 1).Cells(3).Value = MassUnit
             DataGridView1.Rows(TotalNumberRow + 1).Cells(4).Value = MassPercentPerSum
-            DataGridView1.Rows(TotalNumberRow + 1).Cells(5).Value = TotalPerMin
+            DataGridView1.Rows(TotalNumberRow + 1).Cells(5).Value = TotalPerHour
             DataGridView1.Rows(TotalNumberRow + 1).Cells(6).Value = MolarUnit
         Else
-            DataGridView1.Rows(TotalNumberRow).Cells(2).Value = AverMolecMass
+            DataGridView1.Rows(TotalNumberRow).Cells(2).Value = MolarPercentPerSum
             DataGridView1.Rows(TotalNumberRow).Cells(3).Value = MassUnit
             DataGridView1.Rows(TotalNumberRow).Cells(4).Value = MassPercentPerSum
-            DataGridView1.Rows(TotalNumberRow).Cells(5).Value = TotalPerMin
+            DataGridView1.Rows(TotalNumberRow).Cells(5).Value = TotalPerHour
             DataGridView1.Rows(TotalNumberRow).Cells(6).Value = MolarUnit
         End If
         Button_Print.Enabled = True
