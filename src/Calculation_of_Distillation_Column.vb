@@ -200,7 +200,7 @@ Public Class Calculation_of_Distillation_Column
     End Sub
 
     Private Sub Button_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print.Click
-        Dim PrintData As String
+        Dim FilePath As String
         Dim StringToFile As Double
         Dim ColumnString As Integer
         Dim RowNumberString As Integer
@@ -208,39 +208,39 @@ Public Class Calculation_of_Distillation_Column
 
 
         ' separate header from other data 
-        PrintData = TextBox_Path.Text
+        FilePath = TextBox_Path.Text
         ' The last row is written as the SUM row; Print is enabled only after Calculate has added it.
         TotalNumber = DataGridView1.Rows.Count - 1
         ' Each call opens the file, appends the text because of True, and closes it again, so
         ' repeated prints add to the end of the file.
-        My.Computer.FileSystem.WriteAllText(PrintData, "#    MolecMass Molar,% AvM_Mass   Mass,%   Kg/h        KMol/h", True)
-        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
-        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+        My.Computer.FileSystem.WriteAllText(FilePath, "#    MolecMass Molar,% AvM_Mass   Mass,%   Kg/h        KMol/h", True)
+        My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
+        My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
         For RowNumberString = 0 To TotalNumber      ' # of rows
             For ColumnString = 0 To 6               '# of columns
                 If (RowNumberString = TotalNumber And ColumnString = 0) Then
-                    My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, "--------------------------------------------------", True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, "SUM :", True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, "--------------------------------------------------", True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, "SUM :", True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, Chr(9), True)
                 ElseIf (RowNumberString = TotalNumber And ColumnString = 1) Then
                     ' The SUM row has no molecular mass, so an empty field and a tab keep the
                     ' columns aligned.
-                    My.Computer.FileSystem.WriteAllText(PrintData, "", True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, "", True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, Chr(9), True)
                 Else
                     ' The shown text of the cell is converted to Double so it can be written with
                     ' four decimals.
                     StringToFile = DataGridView1.Rows(RowNumberString).Cells(ColumnString).FormattedValue
-                    My.Computer.FileSystem.WriteAllText(PrintData, Format(StringToFile, ".0000"), True)
-                    My.Computer.FileSystem.WriteAllText(PrintData, Chr(9), True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, Format(StringToFile, ".0000"), True)
+                    My.Computer.FileSystem.WriteAllText(FilePath, Chr(9), True)
                 End If
             Next
 
-            My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+            My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
         Next
-        My.Computer.FileSystem.WriteAllText(PrintData, vbNewLine, True)
+        My.Computer.FileSystem.WriteAllText(FilePath, vbNewLine, True)
     End Sub
 
     Private Sub TextBox_Production_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Production.TextChanged
